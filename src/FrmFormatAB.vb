@@ -88,9 +88,7 @@ Partial Public Class FrmFormatAB
         For Each page As TabPage In {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
             ShowMatrix(page)
         Next
-        For Each row As UCFABMacroKey In MacroKeyRows()
-            row.LoadData()
-        Next
+        MacroKey_DefinitionChanged(Me, EventArgs.Empty)
     End Sub
 
     ' Takes every hex box, check box and combo back into the image. The matrix cells and the
@@ -118,8 +116,36 @@ Partial Public Class FrmFormatAB
         Next
     End Sub
 
-    Private Sub ShowError(ByVal ex As Exception)
-        MessageBox.Show(Me, ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+    ' Runs a menu's file job; an error is shown, and the job stops where it failed.
+    Private Sub RunFileJob(ByVal job As Action)
+        Try
+            job()
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ' Reads the image file and shows it; a file that can't be read leaves the image as it was.
+    Friend Sub OpenImage(ByVal name As String)
+        FormatABG.Load(name)
+        FileName = name
+        ShowImage()
+    End Sub
+
+    Friend Sub SaveImage(ByVal name As String)
+        TakeImage()
+        FormatABG.Save(name)
+        FileName = name
+    End Sub
+
+    ' Only the four matrices of the image file replace the current ones.
+    Friend Sub ImportMatrices(ByVal name As String)
+        Dim image As New CFormatAB
+        image.Load(name)
+        FormatABG.Matrix = image.Matrix
+        For Each page As TabPage In {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
+            ShowMatrix(page)
+        Next
     End Sub
 
     Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNew.Click
@@ -129,51 +155,23 @@ Partial Public Class FrmFormatAB
     End Sub
 
     Private Sub mnuOpen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOpen.Click
-        If OpenFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return
-        Try
-            FormatABG.Load(OpenFileDialog1.FileName)
-            FileName = OpenFileDialog1.FileName
-            ShowImage()
-        Catch ex As Exception
-            ShowError(ex)
-        End Try
-    End Sub
-
-    Private Sub SaveImage(ByVal name As String)
-        Try
-            TakeImage()
-            FormatABG.Save(name)
-            FileName = name
-        Catch ex As Exception
-            ShowError(ex)
-        End Try
+        If OpenFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then RunFileJob(Sub() OpenImage(OpenFileDialog1.FileName))
     End Sub
 
     Private Sub mnuSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuSave.Click
         If FileName = "" Then
             mnuSaveAs_Click(sender, e)
         Else
-            SaveImage(FileName)
+            RunFileJob(Sub() SaveImage(FileName))
         End If
     End Sub
 
     Private Sub mnuSaveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuSaveAs.Click
-        If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then SaveImage(SaveFileDialog1.FileName)
+        If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then RunFileJob(Sub() SaveImage(SaveFileDialog1.FileName))
     End Sub
 
-    ' Only the four matrices of the chosen image replace the current ones.
     Private Sub mnuImport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuImport.Click
-        If ImportFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return
-        Try
-            Dim image As New CFormatAB
-            image.Load(ImportFileDialog1.FileName)
-            FormatABG.Matrix = image.Matrix
-            For Each page As TabPage In {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
-                ShowMatrix(page)
-            Next
-        Catch ex As Exception
-            ShowError(ex)
-        End Try
+        If ImportFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then RunFileJob(Sub() ImportMatrices(ImportFileDialog1.FileName))
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExit.Click
