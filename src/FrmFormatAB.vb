@@ -60,6 +60,10 @@ Partial Public Class FrmFormatAB
         Return rows
     End Function
 
+    Private Function MatrixPages() As TabPage()
+        Return {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
+    End Function
+
     ' Shows the cells of one matrix tab.
     Private Sub ShowMatrix(ByVal page As TabPage)
         For Each c As Control In page.Controls
@@ -85,7 +89,7 @@ Partial Public Class FrmFormatAB
         Dim lfnMode As Integer = (FormatABG.SFunc(0) >> 2) And 3
         cboLFnMode.SelectedIndex = If(lfnMode < cboLFnMode.Items.Count, lfnMode, -1)
         cboRFnMode.SelectedIndex = (FormatABG.SFunc(0) >> 4) And 1
-        For Each page As TabPage In {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
+        For Each page As TabPage In MatrixPages()
             ShowMatrix(page)
         Next
         MacroKey_DefinitionChanged(Me, EventArgs.Empty)
@@ -143,7 +147,7 @@ Partial Public Class FrmFormatAB
         Dim image As New CFormatAB
         image.Load(name)
         FormatABG.Matrix = image.Matrix
-        For Each page As TabPage In {tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}
+        For Each page As TabPage In MatrixPages()
             ShowMatrix(page)
         Next
     End Sub
@@ -185,28 +189,15 @@ Partial Public Class FrmFormatAB
     Private Sub btnClearMatrix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClearMatrix0.Click, btnClearMatrix1.Click, btnClearMatrix2.Click, btnClearMatrix3.Click
         Dim m As Integer = Array.IndexOf({btnClearMatrix0, btnClearMatrix1, btnClearMatrix2, btnClearMatrix3}, sender)
         Array.Clear(FormatABG.Matrix(m), 0, CFormatAB.MatrixSize)
-        ShowMatrix({tpgMatrix0, tpgMatrix1, tpgMatrix2, tpgMatrix3}(m))
+        ShowMatrix(MatrixPages()(m))
     End Sub
 
-    Private Sub CopyMatrix(ByVal source As Integer, ByVal target As Integer, ByVal targetPage As TabPage)
+    ' Copy to Matrix1, 2 and 3 copy Matrix0; Copy to Matrix3 on the Matrix 2 tab copies Matrix2.
+    Private Sub btnCopyMatrix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyToMatrix1.Click, btnCopyToMatrix2.Click, btnCopyToMatrix3.Click, btnCopyMatrix2To3.Click
+        Dim source As Integer = If(sender Is btnCopyMatrix2To3, 2, 0)
+        Dim target As Integer = If(sender Is btnCopyToMatrix1, 1, If(sender Is btnCopyToMatrix2, 2, 3))
         FormatABG.Matrix(source).CopyTo(FormatABG.Matrix(target), 0)
-        ShowMatrix(targetPage)
-    End Sub
-
-    Private Sub btnCopyToMatrix1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyToMatrix1.Click
-        CopyMatrix(0, 1, tpgMatrix1)
-    End Sub
-
-    Private Sub btnCopyToMatrix2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyToMatrix2.Click
-        CopyMatrix(0, 2, tpgMatrix2)
-    End Sub
-
-    Private Sub btnCopyToMatrix3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyToMatrix3.Click
-        CopyMatrix(0, 3, tpgMatrix3)
-    End Sub
-
-    Private Sub btnCopyMatrix2To3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCopyMatrix2To3.Click
-        CopyMatrix(2, 3, tpgMatrix3)
+        ShowMatrix(MatrixPages()(target))
     End Sub
 
     ' An ext macro changes the rows after its own too, so every row is shown again.
