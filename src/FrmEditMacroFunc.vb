@@ -49,6 +49,8 @@ Public Class FrmEditMacroFunc
                         ScanCodeEntry.Flag = CByte(128 + a)
                     Case 1 'Sequential at Press
                         ScanCodeEntry.Flag = CByte(144 + a)
+                    Case 2 'Unknown, type bits &H20
+                        ScanCodeEntry.Flag = CByte(160 + a)
                 End Select
             End If
             If rbFunctionKey.Checked Then
@@ -115,9 +117,9 @@ Public Class FrmEditMacroFunc
                 ' CByte throws OverflowException for a value above 255.
                 ScanCodeEntry.USBCode0 = CByte(Me.hexUSBCodeLow.Value)
 
-                ' Masking to the low six bits keeps bits &H40 and &H80 from the typed value, so
-                ' those come only from the page choice.
-                Me.hexPS2Set1.Value = Me.hexPS2Set1.Value And 63
+                ' Masking to the low nibble, as Load reads it back, keeps bits &H10 to &H80 from the
+                ' typed value, so those come only from the page and report-disable choices.
+                Me.hexPS2Set1.Value = Me.hexPS2Set1.Value And 15
                 If Me.rbI2cPage1.Checked Then ScanCodeEntry.PS2Set1Code = CByte(64 Or Me.hexPS2Set1.Value)
                 If Me.rbI2cPage7.Checked Then ScanCodeEntry.PS2Set1Code = CByte(Me.hexPS2Set1.Value)
                 If Me.rbI2cPageC.Checked Then ScanCodeEntry.PS2Set1Code = CByte(128 Or Me.hexPS2Set1.Value)

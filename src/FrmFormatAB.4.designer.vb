@@ -885,7 +885,7 @@ Partial Class FrmFormatAB
         Me.tpgMatrix1.TabIndex = 2
         Me.tpgMatrix1.Text = "Matrix 1"
         Me.tpgMatrix1.UseVisualStyleBackColor = True
-        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix1.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix1.Name = "btnClearMatrix1"
         Me.btnClearMatrix1.Size = New System.Drawing.Size(176, 33)

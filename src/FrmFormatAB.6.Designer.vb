@@ -212,7 +212,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix2
         '
-        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix2.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix2.Name = "btnClearMatrix2"
         Me.btnClearMatrix2.Size = New System.Drawing.Size(176, 33)

@@ -490,7 +490,7 @@ Partial Class FrmFormatAB
         Me.tpgMatrix3.TabIndex = 4
         Me.tpgMatrix3.Text = "Matrix 3"
         Me.tpgMatrix3.UseVisualStyleBackColor = True
-        Me.btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix3.Location = New System.Drawing.Point(115, 785)
         Me.btnClearMatrix3.Name = "btnClearMatrix3"
         Me.btnClearMatrix3.Size = New System.Drawing.Size(176, 33)

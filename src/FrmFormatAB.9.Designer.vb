@@ -564,8 +564,8 @@ Partial Class FrmFormatAB
         Me.mnuImport.Text = "&Import Matrix0 to Matrix3 From..."
         Me.mnuClose.Index = 6
         Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.CtrlC
-        Me.mnuClose.Text = "-"
+        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.CtrlF4
+        Me.mnuClose.Text = "&Close"
         Me.mnuExit.Index = 7
         Me.mnuExit.MergeOrder = 99
         Me.mnuExit.Text = "E&xit"

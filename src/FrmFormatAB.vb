@@ -152,7 +152,8 @@ Partial Public Class FrmFormatAB
         Next
     End Sub
 
-    Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNew.Click
+    ' Close leaves no file open: like New, it starts over on an empty image.
+    Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNew.Click, mnuClose.Click
         FormatABG = New CFormatAB
         FileName = ""
         ShowImage()

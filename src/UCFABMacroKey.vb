@@ -144,6 +144,8 @@ Public Class UCFABMacroKey
                         lblUSBCode.Text = "Pg1"
                     Case &H80
                         lblUSBCode.Text = "PgC"
+                    Case Else
+                        lblUSBCode.Text = "Pg?"
                 End Select
                 ' Hex does not pad, so USBCode1 &H41 with USBCode0 &H04 shows "Pg1 - 14".
                 lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(scanEntry.USBCode1 And &HF) + Hex(scanEntry.USBCode0)
@@ -154,6 +156,8 @@ Public Class UCFABMacroKey
                         lblPS2Set1Code.Text = "Pg1"
                     Case &H80
                         lblPS2Set1Code.Text = "PgC"
+                    Case Else
+                        lblPS2Set1Code.Text = "Pg?"
                 End Select
                 If (scanEntry.PS2Set1Code And &H10) = &H10 Then lblPS2Set1Code.Text = "Dis-" + lblPS2Set1Code.Text
                 lblPS2Set1Code.Text = "I2C-" + lblPS2Set1Code.Text
@@ -191,6 +195,7 @@ Public Class UCFABMacroKey
                 RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
             End If
         End If
+        frm.Dispose()
 
     End Sub
 
@@ -216,5 +221,6 @@ Public Class UCFABMacroKey
             LoadData()
             RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
         End If
+        frm.Dispose()
     End Sub
 End Class

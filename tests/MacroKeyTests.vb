@@ -111,4 +111,27 @@ Public Class MacroKeyTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EditWritesBackTheMacroTypeAndTheI2cCodeAsItReadsThem()
+        Using f As New FrmFormatAB
+            f.Show()
+            FormatABG.ScanCodeTable(130).SetBytes(New Byte() {&HA2, 4, 5, 0, 0, 0}, 0)
+            Dim r As UCFABMacroKey = Row(f, 130)
+            DriveDialog(Of FrmEditMacroFunc)(AddressOf r.btnEdit.PerformClick,
+                Sub(d)
+                    d.cboKey2.SelectedIndex = 6
+                    d.btnOK.PerformClick()
+                End Sub)
+            Assert.Equal(&HA3, FormatABG.ScanCodeTable(130).Flag)
+
+            DriveDialog(Of FrmEditMacroFunc)(AddressOf r.btnEdit.PerformClick,
+                Sub(d)
+                    d.rbNormalKey.Checked = True
+                    d.hexPS2Set1.Text = "1A"
+                    d.btnOK.PerformClick()
+                End Sub)
+            Assert.Equal(&HA, FormatABG.ScanCodeTable(130).PS2Set1Code)
+        End Using
+    End Sub
 End Class

@@ -175,4 +175,16 @@ Public Class MainWindowTests
             Assert.Equal(&HC, File.ReadAllBytes(saved)(SFuncAt))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CloseStartsOverOnAnEmptyImageAndLeavesCtrlCToTheBoxes()
+        Using f As New FrmFormatAB
+            f.OpenImage(TempFile(KnownImage()))
+            Dim processCmdKey As Reflection.MethodInfo = GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.False(CBool(processCmdKey.Invoke(f, {New Message, Keys.Control Or Keys.C})))
+            Assert.Equal("Backspace", ByTag(Of UCFABMatrixKey)(f.tpgMatrix2, "9F").Text)
+            f.mnuClose.PerformClick()
+            Assert.Equal("None", ByTag(Of UCFABMatrixKey)(f.tpgMatrix2, "9F").Text)
+        End Using
+    End Sub
 End Class
