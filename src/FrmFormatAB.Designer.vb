@@ -1077,14 +1077,14 @@ Partial Class FrmFormatAB
         Me.UcfabMacroKey99 = New FlexKeyMatrixEditor.UCFABMacroKey()
         Me.UcfabMacroKey100 = New FlexKeyMatrixEditor.UCFABMacroKey()
 
-        Call InitializeComponentPart2()
-        Call InitializeComponentPart3()
-        Call InitializeComponentPart4()
-        Call InitializeComponentPart5()
-        Call InitializeComponentPart6()
-        Call InitializeComponentPart7()
-        Call InitializeComponentPart8()
-        Call InitializeComponentPart9()
+        Call InitializeHeaderAndSFunc()
+        Call InitializeSFuncAndMatrix0()
+        Call InitializeMatrix0And1()
+        Call InitializeMatrix1()
+        Call InitializeMatrix2()
+        Call InitializeMatrix2And3()
+        Call InitializeMatrix3AndMacroKeys()
+        Call InitializeMacroKeysAndMenu()
     End Sub
 
     'Form overrides dispose to clean up the component list.

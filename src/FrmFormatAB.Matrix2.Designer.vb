@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeMatrix2()
         Me.tpgMatrix2.Controls.Add(Me.Label250)
         Me.tpgMatrix2.Controls.Add(Me.Label251)
         Me.tpgMatrix2.Controls.Add(Me.Label152)

@@ -2,7 +2,7 @@ Partial Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeSFuncAndMatrix0()
         Me.hexSFuncReserved1_9.TabIndex = 75
         Me.hexSFuncReserved1_9.Value = CType(0,Long)
         '

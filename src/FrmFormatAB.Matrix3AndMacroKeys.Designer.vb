@@ -5,7 +5,7 @@ Partial Public Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeMatrix3AndMacroKeys()
         Me.UcfabMatrix3Key118.Location = New System.Drawing.Point(475, 538)
         Me.UcfabMatrix3Key118.Name = "UcfabMatrix3Key118"
         Me.UcfabMatrix3Key118.Size = New System.Drawing.Size(178, 35)

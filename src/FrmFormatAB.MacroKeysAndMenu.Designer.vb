@@ -3,7 +3,7 @@ Partial Class FrmFormatAB
 
     'Windows Form Designer generated code
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeMacroKeysAndMenu()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFormatAB))
         Me.UcfabMacroKey50.TabIndex = 121
         Me.UcfabMacroKey50.Tag = "197"

@@ -2,7 +2,7 @@ Partial Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeMatrix2And3()
         Me.UcfabMatrix2Key62.Tag = "3A"
         Me.UcfabMatrix2Key63.Location = New System.Drawing.Point(293, 293)
         Me.UcfabMatrix2Key63.Name = "UcfabMatrix2Key63"

@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeMatrix0And1()
         Me.UcfabMatrix0Key40.Size = New System.Drawing.Size(178, 35)
         Me.UcfabMatrix0Key40.TabIndex = 212
         Me.UcfabMatrix0Key40.Tag = "88"

@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeHeaderAndSFunc()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFormatAB))
         Me.UcfabMacroKey101 = New FlexKeyMatrixEditor.UCFABMacroKey()
         Me.UcfabMacroKey102 = New FlexKeyMatrixEditor.UCFABMacroKey()
