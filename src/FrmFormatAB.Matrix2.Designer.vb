@@ -1,9 +1,9 @@
 Partial Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
-    'NOTE: La procedura che segue è richiesta da Progettazione Windows Form
-    'Può essere modificata in Progettazione Windows Form.  
-    'Non modificarla nell'editor del codice.
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeMatrix2()
         Me.tpgMatrix2.Controls.Add(Me.Label250)

@@ -2,7 +2,7 @@
 Partial Class UCFABMacroKey
     Inherits System.Windows.Forms.UserControl
 
-    'UserControl1 overrides dispose to clean up the component list.
+    'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
@@ -41,11 +41,11 @@ Partial Class UCFABMacroKey
     Friend WithEvents lblNumlockShiftOffKey As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
 
-    'Required by the UserControl1 Designer
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the UserControl1 Designer
-    'It can be modified using the UserControl1 Designer.  
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
