@@ -5,7 +5,7 @@ Public Class FrmEditMacroFunc
     Public ScanCodeEntry As CFormatAB.CScanCodeEntry
 
     Private Sub FrmEditMacroFunc_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim a As Integer
+        Dim count As Integer
 
 
         ' Without an entry there is nothing to write back, and Load has already cancelled.
@@ -23,19 +23,19 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.PS2Set2Code = CByte(cboKey3.SelectedIndex)
                 ScanCodeEntry.PS2Set3Code = CByte(cboKey4.SelectedIndex)
                 ' The macro length is the index of the last non-zero slot plus one, and index 0
-                ' counts as an empty slot. Gaps before it still count, so keys 5,0,7,0,0 give a =
-                ' 3.
-                a = 5
+                ' counts as an empty slot. Gaps before it still count, so keys 5,0,7,0,0 give a
+                ' count of 3.
+                count = 5
                 If (ScanCodeEntry.PS2Set3Code = 0) Then
-                    a = 4
+                    count = 4
                     If (ScanCodeEntry.PS2Set2Code = 0) Then
-                        a = 3
+                        count = 3
                         If (ScanCodeEntry.PS2Set1Code = 0) Then
-                            a = 2
+                            count = 2
                             If (ScanCodeEntry.USBCode0 = 0) Then
-                                a = 1
+                                count = 1
                                 If (ScanCodeEntry.USBCode1 = 0) Then
-                                    a = 0
+                                    count = 0
                                 End If
                             End If
                         End If
@@ -46,11 +46,11 @@ Public Class FrmEditMacroFunc
                         ' Bit 7 marks a macro and the low bits hold the length. Sequential (144 =
                         ' 128 + 16) also sets bit 4, so a sequential macro with three keys stores
                         ' 147.
-                        ScanCodeEntry.Flag = CByte(128 + a)
+                        ScanCodeEntry.Flag = CByte(128 + count)
                     Case 1 'Sequential at Press
-                        ScanCodeEntry.Flag = CByte(144 + a)
+                        ScanCodeEntry.Flag = CByte(144 + count)
                     Case 2 'Unknown, type bits &H20
-                        ScanCodeEntry.Flag = CByte(160 + a)
+                        ScanCodeEntry.Flag = CByte(160 + count)
                 End Select
             End If
             If rbFunctionKey.Checked Then
@@ -60,19 +60,19 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.USBCode1 = 0
 
                 If chkMake0.Checked Then
-                    ScanCodeEntry.USBCode1 = CByte((ScanCodeEntry.USBCode1 Or CByte(&H1)))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H1)
                 End If
 
                 If chkMake2.Checked Then
-                    ScanCodeEntry.USBCode1 = CByte((ScanCodeEntry.USBCode1 Or CByte(&H4)))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H4)
                 End If
 
                 If chkBreak0.Checked Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(&H10))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H10)
                 End If
 
                 If chkBreak2.Checked Then
-                    ScanCodeEntry.USBCode1 = CByte((ScanCodeEntry.USBCode1 Or CByte(&H40)))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or &H40)
                 End If
 
                 ' Function fields use the same byte positions that Load reads them from.
@@ -96,13 +96,13 @@ Public Class FrmEditMacroFunc
                 ScanCodeEntry.Flag = 0
                 ScanCodeEntry.USBCode1 = 0
                 If chkPS2Set12E0.Checked Then
-                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or CByte(&H8))
+                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or &H8)
                 End If
                 If chkPS2Set12NotTypematic.Checked Then
-                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or CByte(&H4))
+                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or &H4)
                 End If
                 If chkPS2Set12ShiftNumlock.Checked Then
-                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or CByte(&H1))
+                    ScanCodeEntry.Flag = CByte(ScanCodeEntry.Flag Or &H1)
                 End If
                 ' The high nibble is cut to 0-15 so it cannot overlap the page bits (&H40, &H80)
                 ' or the report-disable bit (&H10). High 1A on Page C with report disable becomes
@@ -112,7 +112,7 @@ Public Class FrmEditMacroFunc
                 If Me.rbPage7.Checked Then ScanCodeEntry.USBCode1 = CByte(Me.hexUSBCodeHigh.Value)
                 If Me.rbPageC.Checked Then ScanCodeEntry.USBCode1 = CByte(128 Or Me.hexUSBCodeHigh.Value)
                 If chkUsbReportDis.Checked Then
-                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or CByte(16))
+                    ScanCodeEntry.USBCode1 = CByte(ScanCodeEntry.USBCode1 Or 16)
                 End If
                 ' CByte throws OverflowException for a value above 255.
                 ScanCodeEntry.USBCode0 = CByte(Me.hexUSBCodeLow.Value)
@@ -124,7 +124,7 @@ Public Class FrmEditMacroFunc
                 If Me.rbI2cPage7.Checked Then ScanCodeEntry.PS2Set1Code = CByte(Me.hexPS2Set1.Value)
                 If Me.rbI2cPageC.Checked Then ScanCodeEntry.PS2Set1Code = CByte(128 Or Me.hexPS2Set1.Value)
                 If chkI2cReportDis.Checked Then
-                    ScanCodeEntry.PS2Set1Code = CByte(ScanCodeEntry.PS2Set1Code Or CByte(16))
+                    ScanCodeEntry.PS2Set1Code = CByte(ScanCodeEntry.PS2Set1Code Or 16)
                 End If
 
                 ScanCodeEntry.PS2Set3Code = CByte(Me.hexPS2Set3.Value)
@@ -137,8 +137,8 @@ Public Class FrmEditMacroFunc
     End Sub
 
     Private Sub FrmEditMacroFunc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim a As Integer
-        Dim b As Integer
+        Dim param As Integer
+        Dim code As Integer
 
 
         ' All four panels share one position, and only the one for the checked key type is made
@@ -161,26 +161,25 @@ Public Class FrmEditMacroFunc
             ' A combo index is the stored byte itself, both here and on close. The list order must
             ' match the code order, and a stored code at or beyond the list length makes the
             ' SelectedIndex assignments below throw.
-            a = Common.FormatABG.SKKeyName.Length - 1
-            For b = 0 To a
-                ' A placeholder keeps the indices aligned when a name is missing, for example b =
-                ' 26 gives "SKKey1A".
-                If Common.FormatABG.SKKeyName(b) Is Nothing Then
-                    Me.cboKey0.Items.Add("SKKey" & Hex(b))
-                    Me.cboKey1.Items.Add("SKKey" & Hex(b))
-                    Me.cboKey2.Items.Add("SKKey" & Hex(b))
-                    Me.cboKey3.Items.Add("SKKey" & Hex(b))
-                    Me.cboKey4.Items.Add("SKKey" & Hex(b))
-                    Me.cboNumlockShiftOffKey.Items.Add("SKKey" & Hex(b))
-                    Me.cboNumlockShiftOnKey.Items.Add("SKKey" & Hex(b))
+            For code = 0 To Common.FormatABG.SKKeyName.Length - 1
+                ' A placeholder keeps the indices aligned when a name is missing, for example code
+                ' = 26 gives "SKKey1A".
+                If Common.FormatABG.SKKeyName(code) Is Nothing Then
+                    Me.cboKey0.Items.Add("SKKey" & Hex(code))
+                    Me.cboKey1.Items.Add("SKKey" & Hex(code))
+                    Me.cboKey2.Items.Add("SKKey" & Hex(code))
+                    Me.cboKey3.Items.Add("SKKey" & Hex(code))
+                    Me.cboKey4.Items.Add("SKKey" & Hex(code))
+                    Me.cboNumlockShiftOffKey.Items.Add("SKKey" & Hex(code))
+                    Me.cboNumlockShiftOnKey.Items.Add("SKKey" & Hex(code))
                 Else
-                    Me.cboKey0.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboKey1.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboKey2.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboKey3.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboKey4.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboNumlockShiftOffKey.Items.Add(Common.FormatABG.SKKeyName(b))
-                    Me.cboNumlockShiftOnKey.Items.Add(Common.FormatABG.SKKeyName(b))
+                    Me.cboKey0.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboKey1.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboKey2.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboKey3.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboKey4.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboNumlockShiftOffKey.Items.Add(Common.FormatABG.SKKeyName(code))
+                    Me.cboNumlockShiftOnKey.Items.Add(Common.FormatABG.SKKeyName(code))
                 End If
             Next
             Me.cboMacroType.SelectedIndex = 0
@@ -204,29 +203,28 @@ Public Class FrmEditMacroFunc
             cboFunc2.BeginUpdate()
             cboFunc0Param.BeginUpdate()
             cboFunc2Param.BeginUpdate()
-            a = Common.FormatABG.SKFuncName.Length - 1
-            For b = 0 To a
+            For code = 0 To Common.FormatABG.SKFuncName.Length - 1
                 ' The placeholder also gives SelectedItem a non-null string for the "#" test in
                 ' the selection handlers.
-                If (Common.FormatABG.SKFuncName(b) Is Nothing) Then
-                    Me.cboFunc0.Items.Add("null" & Hex(b))
-                    Me.cboFunc2.Items.Add("null" & Hex(b))
+                If (Common.FormatABG.SKFuncName(code) Is Nothing) Then
+                    Me.cboFunc0.Items.Add("null" & Hex(code))
+                    Me.cboFunc2.Items.Add("null" & Hex(code))
                 Else
-                    Me.cboFunc0.Items.Add(Common.FormatABG.SKFuncName(b))
-                    Me.cboFunc2.Items.Add(Common.FormatABG.SKFuncName(b))
+                    Me.cboFunc0.Items.Add(Common.FormatABG.SKFuncName(code))
+                    Me.cboFunc2.Items.Add(Common.FormatABG.SKFuncName(code))
                 End If
 
             Next
             Me.cboFunc0.SelectedIndex = 0
             Me.cboFunc2.SelectedIndex = 0
-            a = 0
+            param = 0
             ' There are 256 entries, 0 to 255, so any parameter byte maps directly to its index.
             Do
 
-                cboFunc0Param.Items.Add(a.ToString)
-                cboFunc2Param.Items.Add(a.ToString)
-                a = a + 1
-            Loop While (a <= 255)
+                cboFunc0Param.Items.Add(param.ToString)
+                cboFunc2Param.Items.Add(param.ToString)
+                param = param + 1
+            Loop While (param <= 255)
 
             Me.cboFunc0Param.SelectedIndex = 0
             Me.cboFunc2Param.SelectedIndex = 0
