@@ -49,8 +49,8 @@ Public Class UCFABMacroKey
             If CInt(Me.Tag) >= 1 Then
                 ' The slot before is an ext macro head (Flag top bits 10) with a length nibble of
                 ' at least 6, e.g. Flag &H86, so this slot carries its continuation data.
-                Dim scanEntry0 As CFormatAB.CScanCodeEntry = FormatABG.ScanCodeTable(CInt(Me.Tag) - 1)
-                If (scanEntry0.Flag And &HC0) = &H80 AndAlso (scanEntry0.Flag And &HF) >= 6 Then
+                Dim headEntry As CFormatAB.CScanCodeEntry = FormatABG.ScanCodeTable(CInt(Me.Tag) - 1)
+                If (headEntry.Flag And &HC0) = &H80 AndAlso (headEntry.Flag And &HF) >= 6 Then
                     ' ext macro cont
                     lblMacro.Text = "Cont   " + FormatABG.SKKeyName(scanEntry.Flag)
                     lblKey0.Text = FormatABG.SKKeyName(scanEntry.USBCode1)
@@ -66,10 +66,10 @@ Public Class UCFABMacroKey
                 End If
             End If
             If CInt(Me.Tag) >= 2 Then
-                Dim scanEntry0 As CFormatAB.CScanCodeEntry = FormatABG.ScanCodeTable(CInt(Me.Tag) - 2)
+                Dim headEntry As CFormatAB.CScanCodeEntry = FormatABG.ScanCodeTable(CInt(Me.Tag) - 2)
                 ' A head two slots back needs a length nibble of at least 12, e.g. Flag &H8C, to
                 ' reach this slot.
-                If (scanEntry0.Flag And &HC0) = &H80 AndAlso (scanEntry0.Flag And &HF) >= 12 Then
+                If (headEntry.Flag And &HC0) = &H80 AndAlso (headEntry.Flag And &HF) >= 12 Then
                     ' ext macro cont
                     lblMacro.Text = "Cont   " + FormatABG.SKKeyName(scanEntry.Flag)
                     lblKey0.Text = FormatABG.SKKeyName(scanEntry.USBCode1)
